@@ -1,0 +1,33 @@
+Imports Infragistics.Win.UltraWinDock
+
+' Each test opens Form1 as the program does (My.Forms, as My.MyApplication.OnCreateMainForm) and closes it.
+Public Class Form1Tests
+    Implements IDisposable
+
+    Private ReadOnly form As Form1 = My.Forms.Form1
+
+    Public Sub New()
+        form.Show()
+        Application.DoEvents()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        form.Close()
+    End Sub
+
+    ' Where a control stands in the form's client area.
+    Private Function Place(control As Control) As Rectangle
+        Return form.RectangleToClient(control.RectangleToScreen(control.ClientRectangle))
+    End Function
+
+    <Fact>
+    Public Sub OpensWithTheTopBarOverTwoPanesSideBySide()
+        Dim bar = Place(form.UltraPanel1), left = Place(form.UltraPanel2), right = Place(form.UltraPanel3)
+        Assert.Equal(New Rectangle(0, 0, form.ClientSize.Width, bar.Height), bar)
+        Assert.Equal({"Always on Top", "SaveAsXML", "LoadFromXML"}, {form.UltraLabel1.Text, form.UltraButton1.Text, form.UltraButton2.Text})
+        Assert.All({form.UltraLabel1, form.UltraButton1, form.UltraButton2}, Sub(c) Assert.True(bar.Contains(Place(c))))
+        Assert.True(left.Top > bar.Bottom AndAlso left.Left = 0 AndAlso left.Bottom = form.ClientSize.Height)
+        Assert.True(right.Top = left.Top AndAlso right.Left > left.Right AndAlso right.Right = form.ClientSize.Width)
+    End Sub
+
+End Class
