@@ -29,6 +29,7 @@ Namespace Infragistics.Win.UltraWinDock
     End Class
 
     ' Shows one pane: its caption in a strip on top, unless the pane hides it, and its control below.
+    ' A right-click on the caption opens the menu that moves the pane.
     Public Class DockableWindow
         Inherits DockManagerControl
 
@@ -37,6 +38,13 @@ Namespace Infragistics.Win.UltraWinDock
 
         Friend Sub Attach(pane As DockableControlPane)
             _pane = pane
+            If ShowsCaption Then
+                ContextMenuStrip = New ContextMenuStrip()
+                For Each target In {DockedLocation.Floating, DockedLocation.DockedTop, DockedLocation.DockedBottom, DockedLocation.DockedLeft, DockedLocation.DockedRight}
+                    Dim text = If(target = DockedLocation.Floating, "Float", "Dock " & CType(target, DockedSide).ToString())
+                    ContextMenuStrip.Items.Add(text, Nothing, Sub() Owner.Move(pane, target))
+                Next
+            End If
             Invalidate()
         End Sub
 

@@ -61,6 +61,45 @@ Namespace Infragistics.Win.UltraWinDock
             Next
         End Sub
 
+        ' Moves a pane's area: BeforeDockChange may cancel a change of place; docking where the area
+        ' already is raises no event but makes it outermost there again.
+        Friend Sub Move(pane As DockablePaneBase, location As DockedLocation)
+            Dim moves = location <> pane.Area.Location
+            If moves Then
+                Dim e As New BeforeDockChangeEventArgs With {.Pane = pane, .NewDockedLocation = location}
+                RaiseEvent BeforeDockChange(Me, e)
+                If e.Cancel Then Return
+            End If
+            Place(pane.Area, location, False)
+            If moves Then RaiseEvent AfterDockChange(Me, New PaneEventArgs With {.Pane = pane})
+        End Sub
+
+        ' Floats an area in a window of its own, owned by the host's form, or docks it outermost on a side of
+        ' the host (or filling what the others leave); a docked area turned to the other axis keeps its depth.
+        Friend Sub Place(area As DockAreaPane, location As DockedLocation, fill As Boolean)
+            Dim size = area.Size
+            Dim floater = If(area.Location = DockedLocation.Floating, area.Window.FindForm(), Nothing)
+            If location = DockedLocation.Floating Then
+                If floater Is Nothing Then
+                    floater = New Form With {.Owner = HostControl.FindForm(), .ControlBox = False, .ShowInTaskbar = False,
+                                             .FormBorderStyle = FormBorderStyle.SizableToolWindow}
+                    area.Window.Dock = DockStyle.Fill
+                    floater.Controls.Add(area.Window)
+                    floater.Show()
+                End If
+            Else
+                If floater Is Nothing AndAlso (location < DockedLocation.DockedLeft) <> (area.Location < DockedLocation.DockedLeft) Then
+                    size = New Size(size.Height, size.Width)
+                End If
+                area.Window.Dock = If(fill, DockStyle.Fill, CType(location, DockStyle))
+                HostControl.Controls.Add(area.Window)
+                area.Window.SendToBack()
+                floater?.Close()
+            End If
+            area.Location = location
+            area.Size = size
+        End Sub
+
         Public Sub SaveAsXML(path As String)
             Throw New NotImplementedException()
         End Sub
@@ -100,7 +139,7 @@ Namespace Infragistics.Win.UltraWinDock
         End Property
 
         Public Sub Dock(side As DockedSide)
-            Throw New NotImplementedException()
+            Area.Manager.Move(Me, CType(side, DockedLocation))
         End Sub
     End Class
 

@@ -20,6 +20,12 @@ Public Class Form1Tests
         Return form.RectangleToClient(control.RectangleToScreen(control.ClientRectangle))
     End Function
 
+    ' Chooses an item of the menu that a right-click on the window's caption opens.
+    Private Sub Choose(window As DockableWindow, item As String)
+        window.ContextMenuStrip.Items.Cast(Of ToolStripItem).Single(Function(i) i.Text = item).PerformClick()
+        Application.DoEvents()
+    End Sub
+
     <Fact>
     Public Sub OpensWithTheTopBarOverTwoPanesSideBySide()
         Dim bar = Place(form.UltraPanel1), left = Place(form.UltraPanel2), right = Place(form.UltraPanel3)
@@ -28,6 +34,29 @@ Public Class Form1Tests
         Assert.All({form.UltraLabel1, form.UltraButton1, form.UltraButton2}, Sub(c) Assert.True(bar.Contains(Place(c))))
         Assert.True(left.Top > bar.Bottom AndAlso left.Left = 0 AndAlso left.Bottom = form.ClientSize.Height)
         Assert.True(right.Top = left.Top AndAlso right.Left > left.Right AndAlso right.Right = form.ClientSize.Width)
+    End Sub
+
+    <Fact>
+    Public Sub ADockedPaneMovedToTheTopEdgeDocksBelowTheTopArea()
+        Choose(form.DockableWindow3, "Dock Top")
+        Dim bar = Place(form.UltraPanel1)
+        Assert.Equal(DockedLocation.DockedTop, form.UltraDockManager1.DockAreas(2).DockedLocation)
+        Assert.Equal(New Rectangle(0, 0, form.ClientSize.Width, 40), bar)
+        Assert.Equal(40, form.UltraDockManager1.DockAreas("TOP").Size.Height)
+        Assert.True(Place(form.UltraPanel3).Top > bar.Bottom)
+    End Sub
+
+    <Fact>
+    Public Sub AFloatingPaneMayNotDockAtTheTopAreaButMayElsewhere()
+        Dim area = form.UltraDockManager1.DockAreas(1)
+        Choose(form.DockableWindow2, "Float")
+        Choose(form.DockableWindow2, "Dock Top")
+        Assert.Equal(DockedState.Floating, area.DockedState)
+        Assert.NotSame(form, form.UltraPanel2.FindForm())
+        Choose(form.DockableWindow2, "Dock Left")
+        Assert.Equal(DockedLocation.DockedLeft, area.DockedLocation)
+        Dim pane = Place(form.UltraPanel2)
+        Assert.True(pane.Left = 0 AndAlso pane.Top > Place(form.UltraPanel1).Bottom)
     End Sub
 
 End Class
