@@ -100,12 +100,28 @@ Namespace Infragistics.Win.UltraWinDock
             area.Size = size
         End Sub
 
+        ' Writes each area: the docked ones from the outermost in, then the floating ones. Order counts from
+        ' the edge among the areas on the same side.
         Public Sub SaveAsXML(path As String)
-            Throw New NotImplementedException()
+            Dim docked = DockAreas.Where(Function(a) a.Location <> DockedLocation.Floating).
+                OrderByDescending(Function(a) HostControl.Controls.GetChildIndex(a.Window)).ToList()
+            Dim layout = <DockLayout/>
+            For Each area In docked.Concat(DockAreas.Except(docked))
+                Dim order = docked.FindAll(Function(a) a.Location = area.Location).IndexOf(area)
+                layout.Add(<DockArea Guid=<%= area.Id %> Key=<%= area.Key %> DockedLocation=<%= area.Location %>
+                               Fill=<%= area.Window.Dock = DockStyle.Fill %> Width=<%= area.Size.Width %> Height=<%= area.Size.Height %>
+                               Order=<%= If(order < 0, Nothing, CStr(order)) %>/>)
+            Next
+            layout.Save(path)
         End Sub
 
+        ' Puts each area back as saved, from the innermost out, so that each lands outside the ones before.
         Public Sub LoadFromXML(path As String)
-            Throw New NotImplementedException()
+            For Each saved In XElement.Load(path).<DockArea>.Reverse()
+                Dim area = DockAreas.Find(Function(a) a.Id = New Guid(saved.@Guid))
+                Place(area, [Enum].Parse(GetType(DockedLocation), saved.@DockedLocation), saved.@Fill = "true")
+                area.Size = New Size(CInt(saved.@Width), CInt(saved.@Height))
+            Next
         End Sub
     End Class
 

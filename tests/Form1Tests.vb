@@ -5,19 +5,30 @@ Public Class Form1Tests
     Implements IDisposable
 
     Private ReadOnly form As Form1 = My.Forms.Form1
+    Private ReadOnly folder As String = Environment.CurrentDirectory
 
+    ' Each test works in a folder of its own, where C:\DockTest.xml is a file of that name.
     Public Sub New()
+        Environment.CurrentDirectory = IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())).FullName
         form.Show()
         Application.DoEvents()
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
         form.Close()
+        IO.Directory.Delete(Environment.CurrentDirectory, True)
+        Environment.CurrentDirectory = folder
     End Sub
 
     ' Where a control stands in the form's client area.
     Private Function Place(control As Control) As Rectangle
         Return form.RectangleToClient(control.RectangleToScreen(control.ClientRectangle))
+    End Function
+
+    ' Where each area is and its size, and where each pane's control stands.
+    Private Function Layout() As String
+        Return String.Join(" ", form.UltraDockManager1.DockAreas.Select(Function(a) a.DockedLocation.ToString() & a.Size.ToString()).
+            Concat({form.UltraPanel1, form.UltraPanel2, form.UltraPanel3}.Select(Function(p) Place(p).ToString())))
     End Function
 
     ' Chooses an item of the menu that a right-click on the window's caption opens.
@@ -57,6 +68,26 @@ Public Class Form1Tests
         Assert.Equal(DockedLocation.DockedLeft, area.DockedLocation)
         Dim pane = Place(form.UltraPanel2)
         Assert.True(pane.Left = 0 AndAlso pane.Top > Place(form.UltraPanel1).Bottom)
+    End Sub
+
+    <Fact>
+    Public Sub LoadFromXMLPutsBackTheLayoutThatSaveAsXMLSaved()
+        Dim saved = Layout()
+        form.UltraButton1.PerformClick()
+        Choose(form.DockableWindow3, "Dock Top")
+        Choose(form.DockableWindow2, "Float")
+        Assert.NotEqual(saved, Layout())
+        form.UltraButton2.PerformClick()
+        Application.DoEvents()
+        Assert.Equal(saved, Layout())
+    End Sub
+
+    <Fact>
+    Public Sub LoadFromXMLWithoutTheFileChangesNothing()
+        Dim before = Layout()
+        form.UltraButton2.PerformClick()
+        Application.DoEvents()
+        Assert.Equal(before, Layout())
     End Sub
 
 End Class
