@@ -186,16 +186,11 @@ Namespace Infragistics.Win.UltraWinDock
             End Get
         End Property
 
-        ' The area's size on the form: its window less the splitter on its inner edge.
+        ' The area's size on the form: its window less the splitter on its inner edge, which is the size of
+        ' the DockableWindow that the window lays out.
         Public Property Size As Size
             Get
-                If Window Is Nothing Then Return _size
-                Dim s = Window.Size
-                Select Case Window.Dock
-                    Case DockStyle.Top, DockStyle.Bottom : s.Height -= WindowDockingArea.SplitterWidth
-                    Case DockStyle.Left, DockStyle.Right : s.Width -= WindowDockingArea.SplitterWidth
-                End Select
-                Return s
+                Return If(Window Is Nothing, _size, Window.Controls(0).Size)
             End Get
             Set(value As Size)
                 _size = value
