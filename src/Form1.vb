@@ -24,7 +24,11 @@ Public Class Form1
     End Sub
 
     Private Sub UltraButton1_Click(sender As Object, e As EventArgs) Handles UltraButton1.Click
-        UltraDockManager1.SaveAsXML("C:\DockTest.xml")
+        Try
+            UltraDockManager1.SaveAsXML("C:\DockTest.xml")
+        Catch ex As UnauthorizedAccessException
+            MessageBox.Show(ex.Message, UltraButton1.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
     End Sub
 
     Private Sub UltraButton2_Click(sender As Object, e As EventArgs) Handles UltraButton2.Click

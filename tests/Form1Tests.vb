@@ -82,6 +82,23 @@ Public Class Form1Tests
         Assert.Equal(saved, Layout())
     End Sub
 
+    ' Where C:\DockTest.xml may not be written (here a folder of that name stands in the way, which
+    ' even root may not write as a file), SaveAsXML says so in a message box and the form stays.
+    <Fact>
+    Public Sub SaveAsXMLWhereWritingIsDeniedSaysSoAndTheFormStays()
+        IO.Directory.CreateDirectory("C:\DockTest.xml")
+        Dim told As String = Nothing
+        Using closer As New Timer With {.Interval = 100, .Enabled = True}
+            AddHandler closer.Tick, Sub()
+                                        Dim box = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f IsNot form)
+                                        If box IsNot Nothing Then told = box.Text : box.Close()
+                                    End Sub
+            form.UltraButton1.PerformClick()
+        End Using
+        Assert.Equal("SaveAsXML", told)
+        Assert.True(form.Visible)
+    End Sub
+
     <Fact>
     Public Sub LoadFromXMLWithoutTheFileChangesNothing()
         Dim before = Layout()
