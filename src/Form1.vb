@@ -9,15 +9,15 @@ Public Class Form1
     Private Sub UltraDockManager1_AfterDockChange(sender As Object, e As PaneEventArgs) Handles UltraDockManager1.AfterDockChange
         ' After every dock change, put the "TOP" area back on the top edge at 40 pixels high, its
         ' pane's fixed height.
-        CType(UltraDockManager1.DockAreas.Item("TOP"), DockableGroupPane).Dock(DockedSide.Top)
-        CType(UltraDockManager1.DockAreas.Item("TOP"), DockableGroupPane).DockAreaPane.Size = New Size(Me.Width, 40)
+        UltraDockManager1.DockAreas.Item("TOP").Dock(DockedSide.Top)
+        UltraDockManager1.DockAreas.Item("TOP").DockAreaPane.Size = New Size(Me.Width, 40)
     End Sub
 
     Private Sub UltraDockManager1_BeforeDockChange(sender As Object, e As BeforeDockChangeEventArgs) Handles UltraDockManager1.BeforeDockChange
         ' Only floating panes are blocked from the TOP area's location; a pane moved from another
         ' docked spot is not checked.
         If e.Pane.DockedState = Infragistics.Win.UltraWinDock.DockedState.Floating Then
-            If e.NewDockedLocation.Equals(CType(UltraDockManager1.DockAreas("TOP"), Infragistics.Win.UltraWinDock.DockableGroupPane).DockAreaPane.DockedLocation) Then
+            If e.NewDockedLocation.Equals(UltraDockManager1.DockAreas("TOP").DockAreaPane.DockedLocation) Then
                 e.Cancel = True
             End If
         End If
