@@ -100,17 +100,14 @@ Namespace Infragistics.Win.UltraWinDock
             area.Size = size
         End Sub
 
-        ' Writes each area: the docked ones from the outermost in, then the floating ones. Order counts from
-        ' the edge among the areas on the same side.
+        ' Writes each area: the docked ones from the outermost in, then the floating ones.
         Public Sub SaveAsXML(path As String)
             Dim docked = DockAreas.Where(Function(a) a.Location <> DockedLocation.Floating).
                 OrderByDescending(Function(a) HostControl.Controls.GetChildIndex(a.Window)).ToList()
             Dim layout = <DockLayout/>
             For Each area In docked.Concat(DockAreas.Except(docked))
-                Dim order = docked.FindAll(Function(a) a.Location = area.Location).IndexOf(area)
                 layout.Add(<DockArea Guid=<%= area.Id %> Key=<%= area.Key %> DockedLocation=<%= area.Location %>
-                               Fill=<%= area.Window.Dock = DockStyle.Fill %> Width=<%= area.Size.Width %> Height=<%= area.Size.Height %>
-                               Order=<%= If(order < 0, Nothing, CStr(order)) %>/>)
+                               Fill=<%= area.Window.Dock = DockStyle.Fill %> Width=<%= area.Size.Width %> Height=<%= area.Size.Height %>/>)
             Next
             layout.Save(path)
         End Sub
